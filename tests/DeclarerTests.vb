@@ -1,5 +1,3 @@
-Imports Xunit
-
 Public Class DeclarerTests
     <Fact>
     Public Sub ProductLineReadsThisYearAndFullVersion()
