@@ -34,7 +34,7 @@ Module Declarer
     ''' <summary>
     ''' Gets ease-of-use initial application copyright.
     ''' </summary>
-    Public copyright As String = CStr($"2021{IIf(Now.Year = 2021, "", CStr($"-{Now.Year}")).ToString}")
+    Public copyright As String = $"2021{IIf(Now.Year = 2021, "", $"-{Now.Year}")}"
     ''' <summary>
     ''' Gets ease-of-use application theme.
     ''' </summary>
